@@ -47,6 +47,7 @@ Public Class ShowCrystal
     End Sub
 
     Private Sub CallReport()
+        CrystalReportViewer1.ReportSource = rptListAcct1
     End Sub
 
     Private Sub ShowCrystal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed

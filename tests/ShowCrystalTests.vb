@@ -23,4 +23,17 @@ Public Class ShowCrystalTests
             Assert.False(viewer.PreProcessMessage(enter))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LoadHandsTheReportToTheViewer()
+        Using form As New MODRMARETUPDT.ShowCrystal()
+            form.Show()
+            Dim viewer = CType(Control(form, "CrystalReportViewer1"), CrystalReportViewer)
+            Assert.IsType(Of MODRMARETUPDT.OEPrntSRT)(viewer.ReportSource)
+            Assert.True(viewer.DisplayToolbar AndAlso viewer.ShowGotoPageButton AndAlso viewer.ShowZoomButton _
+                AndAlso viewer.DisplayStatusBar AndAlso viewer.ShowCloseButton AndAlso viewer.EnableDrillDown _
+                AndAlso viewer.EnableToolTips)
+            Assert.Equal(ToolPanelViewType.None, viewer.ToolPanelView)
+        End Using
+    End Sub
 End Class
