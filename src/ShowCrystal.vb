@@ -17,7 +17,7 @@ Public Class ShowCrystal
             Case Keys.Enter
                 ' Matches the exact runtime type name, so a derived control class keeps normal
                 ' Enter handling.
-                Select Case ActiveControl.[GetType]().Name.Trim.ToString.ToUpper
+                Select Case ActiveControl.GetType().Name.Trim.ToUpper
                     Case "MaskedTextBox".ToUpper
                         SendKeys.Send("{tab}")
                         Return True
